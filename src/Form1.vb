@@ -21,9 +21,10 @@ Public Class Form1
     Private movingaverage As Double
     Const movingAverageLength = 9
     ''' <summary>
-    ''' The upper bound is 9, so this holds 10 samples: 10 ticks of 500 ms make the 5-second window.
+    ''' The upper bound is movingAverageLength (9), so this holds 10 samples: 10 ticks of 500 ms
+    ''' make the 5-second window.
     ''' </summary>
-    Dim usageArray(9) As Double
+    Dim usageArray(movingAverageLength) As Double
     Dim dblMaxUsageInAverage As Double
     Dim intTotalMeasurements As Integer = 0
     Dim int90100 As Integer = 0
